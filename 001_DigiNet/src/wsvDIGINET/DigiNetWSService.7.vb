@@ -40,7 +40,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function obterMonitoramento(ByVal nome As String, ByVal nrp As String, ByVal status As Integer, ByVal dataInicialInclusao As String, ByVal dataFinalInclusao As String, ByVal dataInicialExecucao As String, ByVal dataFinalExecucao As String) As <System.Xml.Serialization.XmlArrayAttribute("return"),System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> monitoringRemoteOut()
             ' Invoke blocks the calling thread until the response arrives or the request times
             ' out, and a UI thread stops responding meanwhile. A SOAP fault from the service is
@@ -78,7 +78,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function obterMonitoramentoXML(ByVal nome As String, ByVal nrp As String, ByVal status As Integer, ByVal dataInicialInclusao As String, ByVal dataFinalInclusao As String, ByVal dataInicialExecucao As String, ByVal dataFinalExecucao As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' This is the same query as obterMonitoramento, but the service returns the records as
             ' one XML string instead of typed items. The caller parses it.
@@ -114,7 +114,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function obterColaboradorXMLByNrp(ByVal nrp As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' The single nrp argument is sent as given. An empty or Nothing value is not rejected
             ' here.
@@ -145,7 +145,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function ativaInativaColaborador(ByVal pis As String, ByVal status As Integer) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' status goes to the service unchecked. No range or value test happens on this side.
             Dim results() As Object = Me.Invoke("ativaInativaColaborador", New Object() {pis, status})
@@ -176,7 +176,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function insereColaborador(ByVal nome As String, ByVal matricula As String, ByVal pis As String, ByVal mifare As String, ByVal codigoBarras As String, ByVal rfid As String, ByVal tipoIdentificacaoEmpresa As Integer, ByVal identificacaoEmpresa As String, ByVal setor As String, ByVal permiteTeclado As Integer, ByVal cei As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' These eleven values are positional, with pis third. In alteraColaborador pis is
             ' first, so copying an argument list from one call to the other sends each value under
@@ -210,7 +210,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function getRegisterEvents(ByVal deviceExternalId As Long, ByVal instanceId As Long, ByVal startDate As String, ByVal endDate As String) As <System.Xml.Serialization.XmlArrayAttribute("return"),System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> eventResponse()
             ' Both ids are 64-bit Long values and are serialized as such. The two date strings are
             ' not validated here.
@@ -243,7 +243,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function alteraColaborador(ByVal pis As String, ByVal nome As String, ByVal matricula As String, ByVal mifare As String, ByVal codigoBarras As String, ByVal rfid As String, ByVal tipoIdentificacaoEmpresa As Integer, ByVal identificacaoEmpresa As String, ByVal setor As String, ByVal permiteTeclado As Integer, ByVal cei As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' pis leads the list here because it identifies the employee being changed. The
             ' remaining fields follow in a different order from insereColaborador.
@@ -274,7 +274,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function InsertBiometricHex(ByVal pis As String, ByVal biometriaSagem1 As String, ByVal biometriaSagem2 As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Both biometric strings are sent exactly as passed. No length, character or hex check
             ' happens on this side, and an empty or Nothing value is not rejected.
@@ -305,7 +305,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function updateStatusEvent(ByVal eventId As Long, ByVal status As Integer) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' eventId is a Long, so ids beyond the Integer range are carried intact.
             Dim results() As Object = Me.Invoke("updateStatusEvent", New Object() {eventId, status})
@@ -334,7 +334,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function sendUpdateDatetime(ByVal deviceExternalId As Long, ByVal instanceId As Long) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Only the two ids are sent. No date or time value leaves this client, so the clock
             ' value applied to the device is not taken from this machine.
@@ -365,7 +365,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function obterColaboradorXMLSemLigacao() As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' New Object(-1) {} is an empty array, because an upper bound of -1 gives zero
             ' elements. It matches an operation that takes no parameters.
@@ -398,7 +398,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function removeRelacionamentoColaboradorDispositivo(ByVal nrp As String, ByVal pis As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' nrp comes before pis. Both are strings, so swapping them compiles and silently sends
             ' each value under the other's name.
@@ -428,7 +428,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function adicionaRelacionamentoColaboradorDispositivo(ByVal nrp As String, ByVal pis As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' The order is nrp, then pis, as in the remove call. Both are strings, so a swap would
             ' not be caught.
@@ -459,7 +459,7 @@ Namespace wsvDIGINET
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.zalvedor.com.br/", ResponseNamespace:="http://webservice.diginet.zalvedor.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.diginet.digicon.com.br/", ResponseNamespace:="http://webservice.diginet.digicon.com.br/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
         Public Function obterLOG(ByVal nrp As String, ByVal dataInicial As String, ByVal dataFinal As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' The date bounds are sent as unvalidated strings. Whether the range is inclusive is
             ' decided by the service.
