@@ -43,13 +43,14 @@ Public Class DG710
     End Sub
 
     Private Sub Desconectar()
-        If cliente IsNot Nothing Then cliente.Close()
+        Dim conexao As TcpClient = cliente
         cliente = Nothing
+        If conexao IsNot Nothing Then conexao.Close()
     End Sub
 
     ''' <summary>
-    ''' Lê as linhas do leitor e vigia a conexão até Cancelar. O estado só é avisado depois que
-    ''' alguém trata MudouEstadoOnline, ou seja, depois que o construtor retornou.
+    ''' Reads the reader's lines and watches the connection until Cancelar. A state is only
+    ''' raised once MudouEstadoOnline has a handler, that is after the constructor has returned.
     ''' </summary>
     Private Sub Executar()
         Dim estadoAvisado As Integer = -1
