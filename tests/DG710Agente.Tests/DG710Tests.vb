@@ -12,7 +12,6 @@ Public Class DG710Tests
 
     Public Sub New()
         ouvinte.Start()
-        Global.DG710_Agente.My.MySettings.Default("EnderecoDG710") = "127.0.0.1"
         Global.DG710_Agente.My.MySettings.Default("PortaDG710") = CType(ouvinte.LocalEndpoint, IPEndPoint).Port
     End Sub
 
