@@ -58,17 +58,18 @@ Public Class DG710
         Dim buffer(1023) As Byte
         Do Until cancelado
             Dim conexao As TcpClient = cliente
-            Dim estado As TipoStatus = If(conexao Is Nothing, TipoStatus.Offline, TipoStatus.Online)
-            If estado <> estadoAvisado AndAlso MudouEstadoOnlineEvent IsNot Nothing Then
+            Dim soquete As Socket = If(conexao Is Nothing, Nothing, conexao.Client)
+            Dim estado As TipoStatus = If(soquete Is Nothing, TipoStatus.Offline, TipoStatus.Online)
+            If estado <> estadoAvisado AndAlso Not cancelado AndAlso MudouEstadoOnlineEvent IsNot Nothing Then
                 estadoAvisado = estado
                 RaiseEvent MudouEstadoOnline(estado)
             End If
             Try
-                If conexao Is Nothing Then
+                If soquete Is Nothing Then
                     Thread.Sleep(1000)
                     If Not cancelado Then Conectar()
-                ElseIf conexao.Client.Poll(200000, SelectMode.SelectRead) Then
-                    Dim lidos As Integer = conexao.Client.Receive(buffer)
+                ElseIf soquete.Poll(200000, SelectMode.SelectRead) Then
+                    Dim lidos As Integer = soquete.Receive(buffer)
                     If lidos = 0 Then Throw New SocketException(SocketError.ConnectionReset)
                     linha &= Text.Encoding.ASCII.GetString(buffer, 0, lidos)
                     Dim fim As Integer = linha.IndexOf(vbCrLf)
