@@ -15,6 +15,7 @@ Public Class frmENVIO
     End Sub
 
     Private Sub lnkEMPRESA_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkEMPRESA.LinkClicked
+        If pnlPROGRESSO.Visible Then Exit Sub
         btnCANCEL.Visible = False
         ProgressBar1.Style = ProgressBarStyle.Marquee
         pnlPROGRESSO.Visible = True
@@ -40,6 +41,7 @@ Public Class frmENVIO
     End Sub
 
     Private Sub lnkFUNCIONARIOS_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkFUNCIONARIOS.LinkClicked
+        If pnlPROGRESSO.Visible Then Exit Sub
         pnlPROGRESSO.Visible = True
         ProgressBar1.Style = ProgressBarStyle.Blocks
         ProgressBar1.Value = 0
@@ -50,11 +52,12 @@ Public Class frmENVIO
         t = New Threading.Thread(AddressOf EnviaFuncionarios)
         t.Start()
         While t.IsAlive
-            ProgressBar1.Maximum = total
+            Dim xTotal As Integer = total, xPasso As Integer = passo
+            ProgressBar1.Maximum = xTotal
             ' Value outside 0..Maximum makes ProgressBar throw, so it is only set when it fits the
-            ' latest total.
-            If passo <= total Then
-                ProgressBar1.Value = passo
+            ' total just given to Maximum.
+            If xPasso <= xTotal Then
+                ProgressBar1.Value = xPasso
             End If
             Threading.Thread.Sleep(50)
             Application.DoEvents()
@@ -87,6 +90,7 @@ Public Class frmENVIO
     End Sub
 
     Private Sub lnkDATAHORA_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkDATAHORA.LinkClicked
+        If pnlPROGRESSO.Visible Then Exit Sub
         ProgressBar1.Style = ProgressBarStyle.Marquee
         btnCANCEL.Visible = False
         pnlPROGRESSO.Visible = True
