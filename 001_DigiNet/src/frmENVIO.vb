@@ -10,7 +10,7 @@ Public Class frmENVIO
     ''' <summary>
     ''' End stops the whole application, not only this form.
     ''' </summary>
-    Private Sub btnCANCELAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFECHAR.Click
+    Private Sub btnFECHAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFECHAR.Click
         End
     End Sub
 
